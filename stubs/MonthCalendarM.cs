@@ -146,7 +146,7 @@ namespace CyroTix.Win.Control
         private const string FileName = "CustomDate.xml";
 
         private readonly SortedDictionary<DateTime, CustomDate> customDates = new SortedDictionary<DateTime, CustomDate>();
-        private readonly ToolTip toolTip = new ToolTip();
+        private readonly ToolTip toolTip = new ToolTip { ShowAlways = true };
         private DateTime selectedDate = DateTime.Today;
         private DateTime shownMonth = new DateTime(DateTime.Today.Year, DateTime.Today.Month, 1);
         private DateTime minDate = new DateTime(1753, 1, 1);
@@ -444,6 +444,7 @@ namespace CyroTix.Win.Control
                     else
                     {
                         using (Brush brush = new LinearGradientBrush(bounds, ActiveDayStyle.GradationStartColor, ActiveDayStyle.GradationEndColor, LinearGradientMode.Vertical)) g.FillRectangle(brush, inner);
+                        text = ForeColor;
                     }
                 }
                 TextRenderer.DrawText(g, day.Day.ToString(), Font, bounds, text);

@@ -229,6 +229,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub MultiSelectReportsTheRangeWithShiftClick()
         Dim hint As Label = Find(Of Label)("Label4")
+        Assert.False(hint.Visible)
         Find(Of RadioButton)("RadioButton2").Checked = True
         Assert.True(hint.Visible)
 
@@ -360,13 +361,15 @@ Public Class Form1Tests
     <Fact>
     Public Sub ViewShowsTheEntriesAndDeleteFollowsTheRows()
         ShowTab("tabPage2")
-        ClickButton("btnCustomDateView")
+        ClickButton("btnCustomDateAppend")
+        ClickButton("btnCustomDateSave")
+        ClickButton("btnCustomDataDel")
+        ClickButton("btnCustomFileRead")
         Assert.Equal(0, GridRows())
         Assert.False(Find(Of Button)("btnCdDel").Enabled)
 
-        calendar.CustomDateAdd(New CustomDate(ThisMonth(2), Color.Green, Color.White, "x"))
         ClickButton("btnCustomDateView")
-        Assert.Equal(1, GridRows())
+        Assert.Equal(6, GridRows())
         Assert.True(Find(Of Button)("btnCdDel").Enabled)
     End Sub
 
@@ -421,7 +424,8 @@ Public Class Form1Tests
         ClickButton("btnCustomFileRead")
 
         Assert.Equal("カスタム日付設定ファイル[" & SavedFile & " の読込みが完了しました...", TextOf("lblCustomDateMessage"))
-        Assert.Equal(New Integer() {5, 10, 15, 17, 23, 24}, calendar.CustomDate.Select(Function(c) c.TargetDate.Day))
+        Assert.Equal(New String() {"5 特別な日", "10 カスタム日付上書き", "15 誕生日", "17 カスタム日付上書き", "23 休暇", "24 休暇"},
+                     calendar.CustomDate.Select(Function(c) c.TargetDate.Day & " " & c.ToolTip))
         AssertColor(Color.Red, CellColor(ThisMonth(24)))
     End Sub
 

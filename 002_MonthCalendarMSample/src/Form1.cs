@@ -1225,6 +1225,7 @@ namespace MonthCalendarMSample
             MultiSelMsgLabel.Name = "MultiSelMsgLabel";
             MultiSelMsgLabel.Size = new Size(373, 12);
             MultiSelMsgLabel.TabIndex = 11;
+            MultiSelMsgLabel.Visible = false;
             MultiSelMsgLabel.Text = "開始日を選択（クリック）してから、Shiftキーを押しながら終了日をクリックします。";
             //
             // Label1

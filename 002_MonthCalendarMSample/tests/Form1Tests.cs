@@ -269,6 +269,7 @@ namespace MonthCalendarMSample.Tests
         public void MultiSelectReportsTheRangeWithShiftClick()
         {
             Label hint = Find<Label>("MultiSelMsgLabel");
+            Assert.False(hint.Visible);
             Find<RadioButton>("MultiSelectOn").Checked = true;
             Assert.True(hint.Visible);
 
@@ -407,13 +408,15 @@ namespace MonthCalendarMSample.Tests
         public void ViewShowsTheEntriesAndDeleteFollowsTheRows()
         {
             ShowTab("tabPage2");
-            ClickButton("btnCustomDateView");
+            ClickButton("btnCustomDateAppend");
+            ClickButton("btnCustomDateSave");
+            ClickButton("btnCustomDataDel");
+            ClickButton("btnCustomFileRead");
             Assert.Equal(0, GridRows());
             Assert.False(Find<Button>("btnCdDel").Enabled);
 
-            calendar.CustomDateAdd(new CustomDate(ThisMonth(2), Color.Green, Color.White, "x"));
             ClickButton("btnCustomDateView");
-            Assert.Equal(1, GridRows());
+            Assert.Equal(6, GridRows());
             Assert.True(Find<Button>("btnCdDel").Enabled);
         }
 
@@ -471,7 +474,8 @@ namespace MonthCalendarMSample.Tests
             ClickButton("btnCustomFileRead");
 
             Assert.Equal("カスタム日付設定ファイル[" + SavedFile + " の読込みが完了しました...", TextOf("lblCustomDateMessage"));
-            Assert.Equal(new[] { 5, 10, 15, 17, 23, 24 }, calendar.CustomDate.Select(c => c.TargetDate.Day));
+            Assert.Equal(new[] { "5 特別な日", "10 カスタム日付上書き", "15 誕生日", "17 カスタム日付上書き", "23 休暇", "24 休暇" },
+                calendar.CustomDate.Select(c => c.TargetDate.Day + " " + c.ToolTip));
             AssertColor(Color.Red, CellColor(ThisMonth(24)));
         }
 
