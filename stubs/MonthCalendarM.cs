@@ -280,9 +280,10 @@ namespace CyroTix.Win.Control
         /// <summary>Replaces the custom dates with those of CustomDate.xml in the program's folder.</summary>
         public void CustomDateFileRead()
         {
-            using (Stream stream = File.OpenRead(DefaultFile))
+            string path = DefaultFile;
+            using (Stream stream = File.OpenRead(path))
             {
-                ApplyRead(Read(stream), DefaultFile);
+                ApplyRead(Read(stream), path);
             }
         }
 
