@@ -386,7 +386,13 @@ namespace CyroTix.Win.Control
 
         private DateTime FirstShownDay
         {
-            get { return shownMonth.AddDays(-(((int)shownMonth.DayOfWeek - (int)startOfWeek + 7) % 7)); }
+            get { return shownMonth.AddDays(-DaysFromWeekStart(shownMonth)); }
+        }
+
+        /// <summary>The day's column, counted from StartOfWeek.</summary>
+        private int DaysFromWeekStart(DateTime day)
+        {
+            return ((int)day.DayOfWeek - (int)startOfWeek + 7) % 7;
         }
 
         private Rectangle DayRectangle(int index)
@@ -534,7 +540,7 @@ namespace CyroTix.Win.Control
         protected override void OnKeyDown(KeyEventArgs e)
         {
             base.OnKeyDown(e);
-            int fromWeekStart = ((int)selectedDate.DayOfWeek - (int)startOfWeek + 7) % 7;
+            int fromWeekStart = DaysFromWeekStart(selectedDate);
             switch (e.KeyCode)
             {
                 case Keys.Left: MoveTo(selectedDate.AddDays(-1)); break;
