@@ -289,7 +289,8 @@ namespace CyroTix.Win.Control
 
         /// <summary>
         /// Reads CustomDate.xml off the UI thread and applies it on the owner's thread. A missing
-        /// file throws before this returns.
+        /// file throws before this returns; a file that can't be read is
+        /// reported in an error box on the owner's thread.
         /// </summary>
         public void CustomDateFileReadAsync(Control owner)
         {
@@ -297,9 +298,21 @@ namespace CyroTix.Win.Control
             Stream stream = File.OpenRead(path);
             ThreadPool.QueueUserWorkItem(delegate
             {
-                List<CustomDate> values;
-                using (stream) values = Read(stream);
-                owner.BeginInvoke((MethodInvoker)delegate { ApplyRead(values, path); });
+                List<CustomDate> values = null;
+                Exception error = null;
+                try
+                {
+                    using (stream) values = Read(stream);
+                }
+                catch (Exception ex)
+                {
+                    error = ex;
+                }
+                owner.BeginInvoke((MethodInvoker)delegate
+                {
+                    if (error != null) MessageBox.Show(owner, error.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error);
+                    else ApplyRead(values, path);
+                });
             });
         }
 
@@ -334,7 +347,7 @@ namespace CyroTix.Win.Control
         {
             date = date.Date;
             if (!Allowed(date, date)) return false;
-            bool changed = date != selectedDate;
+            bool changed = date != selectedDate || rangeEnd.HasValue;
             selectedDate = date;
             shownMonth = new DateTime(date.Year, date.Month, 1);
             rangeEnd = null;

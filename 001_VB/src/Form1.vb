@@ -362,7 +362,7 @@ Public Class Form1
                 'ダイアログボックスの表示
                 If dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     lblActiveDayStyle_BorderColor.BackColor = dialog.Color
-                    MonthCalendarM.CtrlStyle.ActiveBorder = Color.Blue
+                    MonthCalendarM.CtrlStyle.ActiveBorder = dialog.Color
                     MonthCalendarM.ActiveDayStyle.BorderColor = dialog.Color
                 End If
             End Using

@@ -87,29 +87,38 @@ Public Class Form1Tests
 
     ''' <summary>Runs open, answering the modal window it shows with answer.</summary>
     Private Shared Sub WithDialog(open As Action, answer As Action(Of Form))
-        Dim idle As EventHandler = Nothing
-        idle = Sub(sender, e)
-                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                   If dialog Is Nothing Then Return
-                   RemoveHandler Application.Idle, idle
-                   answer(dialog)
-               End Sub
-        AddHandler Application.Idle, idle
-        Try
+        ' A timer, because a box shown from a BeginInvoke callback runs its loop without Idle.
+        Using timer As New Timer With {.Interval = 10}
+            AddHandler timer.Tick, Sub(sender, e)
+                                       Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                       If dialog Is Nothing Then Return
+                                       timer.Stop()
+                                       answer(dialog)
+                                   End Sub
+            timer.Start()
             open()
-        Finally
-            RemoveHandler Application.Idle, idle
-        End Try
+        End Using
     End Sub
 
+    Private Shared boxText As String
+
     Private Shared Function MessageBoxText(open As Action) As String
-        Dim text As String = Nothing
+        boxText = Nothing
         WithDialog(open, Sub(box)
-                             text = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                             boxText = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
                              box.Close()
                          End Sub)
-        Return text
+        Return boxText
     End Function
+
+    ''' <summary>Lets the form take its messages until condition holds, for at most two seconds.</summary>
+    Private Shared Sub WaitFor(condition As Func(Of Boolean))
+        For i As Integer = 1 To 200
+            If condition() Then Return
+            Threading.Thread.Sleep(10)
+            Application.DoEvents()
+        Next
+    End Sub
 
     ''' <summary>Opens a colour dialog with a button; picks the second base colour and presses OK, or presses Cancel.</summary>
     Private Sub PickColor(button As String, ok As Boolean)
@@ -244,6 +253,8 @@ Public Class Form1Tests
 
         Assert.Equal(Day(ThisMonth(8)), TextOf("lblStart"))
         Assert.Equal(Day(ThisMonth(20)), TextOf("lblEnd"))
+        Click(DayPoint(ThisMonth(20)))
+        Assert.Equal("", TextOf("lblEnd"))
         Find(Of RadioButton)("RadioButton1").Checked = True
         Assert.False(hint.Visible)
     End Sub
@@ -310,6 +321,7 @@ Public Class Form1Tests
         PickColor("Button1", True)
         AssertColor(Picked, Find(Of Label)("lblActiveDayStyle_BorderColor").BackColor)
         AssertColor(Picked, Pixel(border))
+        AssertColor(Picked, calendar.CtrlStyle.ActiveBorder)
 
         Find(Of ComboBox)("cmbActiveBorderStyle").SelectedIndex = 1
         Assert.False(Find(Of GroupBox)("GroupBox7").Enabled)
@@ -434,17 +446,19 @@ Public Class Form1Tests
         ShowTab("tabPage2")
         File.Delete(SavedFile)
         Assert.Contains("CustomDate.xml", MessageBoxText(Sub() ClickButton("btnCustomFileReadAsync")))
+        File.WriteAllText(SavedFile, "<CustomDates>")
+        Dim broken As String = MessageBoxText(Sub() ClickButton("btnCustomFileRead"))
+        Assert.Equal(broken, MessageBoxText(Sub()
+                                                ClickButton("btnCustomFileReadAsync")
+                                                WaitFor(Function() boxText IsNot Nothing)
+                                            End Sub))
 
         ClickButton("btnCustomDateAppend")
         ClickButton("btnCustomDateSave")
         ClickButton("btnCustomDataDel")
         ClickButton("btnCustomFileReadAsync")
         Dim done As String = "カスタム日付設定ファイル[" & SavedFile & " の読込みが完了しました..."
-        For i As Integer = 1 To 200
-            If TextOf("lblCustomDateMessage") = done Then Exit For
-            Threading.Thread.Sleep(10)
-            Application.DoEvents()
-        Next
+        WaitFor(Function() TextOf("lblCustomDateMessage") = done)
 
         Assert.Equal(done, TextOf("lblCustomDateMessage"))
         Assert.Equal(6, calendar.CustomDate.Count)

@@ -113,28 +113,42 @@ namespace MonthCalendarMSample.Tests
         /// <summary>Runs open, answering the modal window it shows with answer.</summary>
         private static void WithDialog(Action open, Action<Form> answer)
         {
-            EventHandler idle = null;
-            idle = delegate
+            // A timer, because a box shown from a BeginInvoke callback runs its loop without Idle.
+            using (Timer timer = new Timer { Interval = 10 })
             {
-                Form dialog = Application.OpenForms.Cast<Form>().FirstOrDefault(f => f.Modal);
-                if (dialog == null) return;
-                Application.Idle -= idle;
-                answer(dialog);
-            };
-            Application.Idle += idle;
-            try { open(); }
-            finally { Application.Idle -= idle; }
+                timer.Tick += delegate
+                {
+                    Form dialog = Application.OpenForms.Cast<Form>().FirstOrDefault(f => f.Modal);
+                    if (dialog == null) return;
+                    timer.Stop();
+                    answer(dialog);
+                };
+                timer.Start();
+                open();
+            }
         }
+
+        private static string boxText;
 
         private static string MessageBoxText(Action open)
         {
-            string text = null;
+            boxText = null;
             WithDialog(open, box =>
             {
-                text = (string)box.GetType().GetField("msgbox_text", BindingFlags.NonPublic | BindingFlags.Instance).GetValue(box);
+                boxText = (string)box.GetType().GetField("msgbox_text", BindingFlags.NonPublic | BindingFlags.Instance).GetValue(box);
                 box.Close();
             });
-            return text;
+            return boxText;
+        }
+
+        /// <summary>Lets the form take its messages until condition holds, for at most two seconds.</summary>
+        private static void WaitFor(Func<bool> condition)
+        {
+            for (int i = 0; i < 200 && !condition(); i++)
+            {
+                System.Threading.Thread.Sleep(10);
+                Application.DoEvents();
+            }
         }
 
         /// <summary>Opens a colour dialog with a button; picks the second base colour and presses OK, or presses Cancel.</summary>
@@ -281,6 +295,8 @@ namespace MonthCalendarMSample.Tests
 
             Assert.Equal(Day(ThisMonth(8)), TextOf("lblStart"));
             Assert.Equal(Day(ThisMonth(20)), TextOf("lblEnd"));
+            Click(DayPoint(ThisMonth(20)));
+            Assert.Equal("", TextOf("lblEnd"));
             Find<RadioButton>("MultiSelectOff").Checked = true;
             Assert.False(hint.Visible);
         }
@@ -485,17 +501,20 @@ namespace MonthCalendarMSample.Tests
             ShowTab("tabPage2");
             File.Delete(SavedFile);
             Assert.Contains("CustomDate.xml", MessageBoxText(() => ClickButton("btnCustomFileReadAsync")));
+            File.WriteAllText(SavedFile, "<CustomDates>");
+            string broken = MessageBoxText(() => ClickButton("btnCustomFileRead"));
+            Assert.Equal(broken, MessageBoxText(() =>
+            {
+                ClickButton("btnCustomFileReadAsync");
+                WaitFor(() => boxText != null);
+            }));
 
             ClickButton("btnCustomDateAppend");
             ClickButton("btnCustomDateSave");
             ClickButton("btnCustomDataDel");
             ClickButton("btnCustomFileReadAsync");
             string done = "カスタム日付設定ファイル[" + SavedFile + " の読込みが完了しました...";
-            for (int i = 0; i < 200 && TextOf("lblCustomDateMessage") != done; i++)
-            {
-                System.Threading.Thread.Sleep(10);
-                Application.DoEvents();
-            }
+            WaitFor(() => TextOf("lblCustomDateMessage") == done);
 
             Assert.Equal(done, TextOf("lblCustomDateMessage"));
             Assert.Equal(6, calendar.CustomDate.Count);
