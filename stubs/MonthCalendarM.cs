@@ -514,7 +514,9 @@ namespace CyroTix.Win.Control
         protected override void OnMouseDoubleClick(MouseEventArgs e)
         {
             base.OnMouseDoubleClick(e);
-            if (e.Button == MouseButtons.Left && DayAt(e.Location).HasValue && DoubleClickDate != null) DoubleClickDate(this, EventArgs.Empty);
+            // The second of two quick clicks on the header arrives here; it counts as a click too.
+            if (e.Y < HeaderHeight) OnMouseClick(e);
+            else if (e.Button == MouseButtons.Left && DayAt(e.Location).HasValue && DoubleClickDate != null) DoubleClickDate(this, EventArgs.Empty);
         }
 
         protected override void OnMouseMove(MouseEventArgs e)

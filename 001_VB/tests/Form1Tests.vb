@@ -294,6 +294,10 @@ Public Class Form1Tests
         Assert.Equal(New Date(2027, 1, 28), calendar.SelectedDate)
         Click(DayPoint(New Date(2027, 2, 15)))
         Assert.Equal("2027/02/15", TextOf("lblStart"))
+        Click([next])
+        Click([next], "OnMouseDoubleClick")
+        Click(DayPoint(New Date(2027, 4, 15)))
+        Assert.Equal("2027/04/15", TextOf("lblStart"))
     End Sub
 
     <Fact>

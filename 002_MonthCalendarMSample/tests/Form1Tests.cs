@@ -340,6 +340,10 @@ namespace MonthCalendarMSample.Tests
             Assert.Equal(new DateTime(2027, 1, 28), calendar.SelectedDate);
             Click(DayPoint(new DateTime(2027, 2, 15)));
             Assert.Equal("2027/02/15", TextOf("lblStart"));
+            Click(next);
+            Click(next, "OnMouseDoubleClick");
+            Click(DayPoint(new DateTime(2027, 4, 15)));
+            Assert.Equal("2027/04/15", TextOf("lblStart"));
         }
 
         [Fact]
