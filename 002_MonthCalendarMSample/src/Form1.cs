@@ -58,9 +58,8 @@ namespace MonthCalendarMSample
         private void Form_Load(object sender, EventArgs e)
         {
             cmbStartOfWeek.SelectedIndex = 0;
-            // Building the date from year, month and day drops the time part, so the selected date
-            // is midnight today.
-            MonthCalendarM.SelectedDate = new DateTime(DateTime.Today.Year, DateTime.Today.Month, DateTime.Today.Day); ;
+            // DateTime.Today has no time part, so the selected date is midnight today.
+            MonthCalendarM.SelectedDate = DateTime.Today;
             lblStart.Text = MonthCalendarM.SelectedDate.ToString("yyyy/MM/dd");
         }
 
@@ -386,7 +385,7 @@ namespace MonthCalendarMSample
             {
                 // The delete button is enabled only while the grid has rows, which keeps
                 // btnCdDel_Click from running against an empty grid when no cell can be selected.
-                btnCdDel.Enabled = dataGridView1.Rows.Count > 0 ? true : false;
+                btnCdDel.Enabled = dataGridView1.Rows.Count > 0;
             }
             catch (Exception ex)
             {
