@@ -57,31 +57,31 @@ Public Class Form1
     End Sub
 
     ' クリックされた日付を表示
-    Private Sub MonthCalendarM1_ClickDate(ByVal sender As System.Object, ByVal e As WiseupSoft.Win.Control.ClickDateEventArgs) Handles MonthCalendarM.ClickDate
+    Private Sub MonthCalendarM_ClickDate(ByVal sender As System.Object, ByVal e As WiseupSoft.Win.Control.ClickDateEventArgs) Handles MonthCalendarM.ClickDate
         lblStart.Text = e.Date.ToString("yyyy/MM/dd")   'クリック日を表示
-        ' This clears any out-of-range message left by MonthCalendarM1_ArgumentOutOfRange.
+        ' This clears any out-of-range message left by MonthCalendarM_ArgumentOutOfRange.
         lblMsg.Text = Nothing
     End Sub
 
     'ダブルクリックされた日付を表示
-    Private Sub MonthCalendarM1_DoubleClickDate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonthCalendarM.DoubleClickDate
+    Private Sub MonthCalendarM_DoubleClickDate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonthCalendarM.DoubleClickDate
         ' The event arguments carry no date, so the date is read back from SelectedDate.
         MessageBox.Show(String.Format("日付がダブルクリックされました。選択日:{0}", MonthCalendarM.SelectedDate.ToString("yyyy/MM/dd")))
     End Sub
 
-    Private Sub MonthCalendarM1_EnterKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonthCalendarM.EnterKeyClick
+    Private Sub MonthCalendarM_EnterKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonthCalendarM.EnterKeyClick
         MessageBox.Show("[Enter]キーが押下されました。")
     End Sub
 
     '日付を複数選択したときの処理
-    Private Sub MonthCalendarMini1_DateMultiSelected(ByVal sender As System.Object, ByVal e As WiseupSoft.Win.Control.DateRangeEventArgs) Handles MonthCalendarM.MultiDateSelected
+    Private Sub MonthCalendarM_MultiDateSelected(ByVal sender As System.Object, ByVal e As WiseupSoft.Win.Control.DateRangeEventArgs) Handles MonthCalendarM.MultiDateSelected
         lblStart.Text = e.Start.ToString("yyyy/MM/dd")  '開始日を表示
         lblEnd.Text = e.End.ToString("yyyy/MM/dd")      '終了日を表示
         lblMsg.Text = Nothing
     End Sub
 
     '許容される日付の範囲以外が選択されようとしたときの処理
-    Private Sub MonthCalendarM1_ArgumentOutOfRange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonthCalendarM.ArgumentOutOfRange
+    Private Sub MonthCalendarM_ArgumentOutOfRange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonthCalendarM.ArgumentOutOfRange
         ' The message stays until a click, a range selection or a date change clears lblMsg.
         lblMsg.Text = "最小値から最大値以外の日付が設定されました。"
     End Sub
@@ -116,7 +116,7 @@ Public Class Form1
 
     'Ver.2.1.1
     'カスタム日付の設定を完了時に実行されるイベント
-    Private Sub MonthCalendarM1_CustomDateReadCompleted(ByVal sender As System.Object, ByVal e As WiseupSoft.Win.Control.CustomDateReadCompletedEventArgs) Handles MonthCalendarM.CustomDateReadCompleted
+    Private Sub MonthCalendarM_CustomDateReadCompleted(ByVal sender As System.Object, ByVal e As WiseupSoft.Win.Control.CustomDateReadCompletedEventArgs) Handles MonthCalendarM.CustomDateReadCompleted
         Dim ex As Exception
         Try
             lblCustomDateMessage.Text = String.Format("カスタム日付設定ファイル[{0} の読込みが完了しました...", e.ReadFile)
@@ -127,7 +127,7 @@ Public Class Form1
 
 
     'カスタム日付の追加
-    Private Sub btnCustomDateAppend_Click_1(ByVal sender As System.Object, _
+    Private Sub btnCustomDateAppend_Click(ByVal sender As System.Object, _
                                             ByVal e As System.EventArgs) _
                                             Handles btnCustomDateAppend.Click
         Dim ex As Exception
@@ -225,7 +225,7 @@ Public Class Form1
 
     'Ver.2.1.3
     'カスタム日付の追加を完了時に実行されるイベント
-    Private Sub MonthCalendarM1_CustomDateAddCompleted(ByVal sender As System.Object, ByVal e As WiseupSoft.Win.Control.CustomDateAddEventArgs) Handles MonthCalendarM.CustomDateAddCompleted
+    Private Sub MonthCalendarM_CustomDateAddCompleted(ByVal sender As System.Object, ByVal e As WiseupSoft.Win.Control.CustomDateAddEventArgs) Handles MonthCalendarM.CustomDateAddCompleted
         Dim ex As Exception
         Try
             ' After each registered date, the grid is refreshed by calling the view handler
@@ -250,7 +250,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub MonthCalendarM1_CustomDateSaveCompleted(ByVal sender As System.Object, ByVal e As WiseupSoft.Win.Control.CustomDateSaveCompletedEventArgs) Handles MonthCalendarM.CustomDateSaveCompleted
+    Private Sub MonthCalendarM_CustomDateSaveCompleted(ByVal sender As System.Object, ByVal e As WiseupSoft.Win.Control.CustomDateSaveCompletedEventArgs) Handles MonthCalendarM.CustomDateSaveCompleted
         Dim ex As Exception
         Try
             lblCustomDateMessage.Text = String.Format("カスタム日付設定ファイル[{0} の保存が完了しました...", e.SaveFile)
@@ -273,7 +273,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub MonthCalendarM1_SelectedDateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonthCalendarM.SelectedDateChanged
+    Private Sub MonthCalendarM_SelectedDateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonthCalendarM.SelectedDateChanged
         lblStart.Text = MonthCalendarM.SelectedDate.ToString("yyyy/MM/dd")   '選択した日を表示
         ' Keeping cdTargetDate on the selected day makes 登 録 register the day last chosen on the
         ' calendar.
@@ -310,12 +310,12 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub MonthCalendarM1_CustomDateRemoveCompleted(ByVal sender As System.Object, ByVal e As WiseupSoft.Win.Control.CustomDateRemoveEventArgs) Handles MonthCalendarM.CustomDateRemoveCompleted
+    Private Sub MonthCalendarM_CustomDateRemoveCompleted(ByVal sender As System.Object, ByVal e As WiseupSoft.Win.Control.CustomDateRemoveEventArgs) Handles MonthCalendarM.CustomDateRemoveCompleted
         lblCustomDateMessage.Text = String.Format("カスタム日付データ {0} が削除されました...", e.Value.ToString("yyyy/MM/dd"))
         btnCustomDateView_Click(sender, EventArgs.Empty)
     End Sub
 
-    Private Sub MonthCalendarM1_CustomDateClearCompleted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonthCalendarM.CustomDateClearCompleted
+    Private Sub MonthCalendarM_CustomDateClearCompleted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonthCalendarM.CustomDateClearCompleted
         lblCustomDateMessage.Text = "カスタム日付データすべての削除が正常に完了しました..."
         btnCustomDateView_Click(sender, EventArgs.Empty)
     End Sub

@@ -35,8 +35,8 @@ namespace MonthCalendarMSample
             MonthCalendarM.CustomDateAddCompleted += MonthCalendarM_CustomDateAddCompleted;
             MonthCalendarM.CustomDateSaveCompleted += MonthCalendarM_CustomDateSaveCompleted;
             MonthCalendarM.CustomDateReadCompleted += MonthCalendarM_CustomDateReadCompleted;
-            MonthCalendarM.CustomDateClearCompleted += MonthCalendarM1_CustomDateClearCompleted;
-            MonthCalendarM.CustomDateRemoveCompleted += MonthCalendarM1_CustomDateRemoveCompleted;
+            MonthCalendarM.CustomDateClearCompleted += MonthCalendarM_CustomDateClearCompleted;
+            MonthCalendarM.CustomDateRemoveCompleted += MonthCalendarM_CustomDateRemoveCompleted;
             // Setting index 0 here fires the style handler, which sets a rectangle border and
             // enables only the rectangle colour group.
             cmbActiveBorderStyle.SelectedIndex = 0;
@@ -367,13 +367,13 @@ namespace MonthCalendarMSample
             }
         }
 
-        private void MonthCalendarM1_CustomDateRemoveCompleted(object sender, CustomDateRemoveEventArgs e)
+        private void MonthCalendarM_CustomDateRemoveCompleted(object sender, CustomDateRemoveEventArgs e)
         {
             lblCustomDateMessage.Text = string.Format("カスタム日付データ {0} が削除されました...", e.Value.ToString("yyyy/MM/dd"));
             btnCustomDateView_Click(sender, EventArgs.Empty);
         }
 
-        private void MonthCalendarM1_CustomDateClearCompleted(object sender, EventArgs e)
+        private void MonthCalendarM_CustomDateClearCompleted(object sender, EventArgs e)
         {
             lblCustomDateMessage.Text = "カスタム日付データすべての削除が正常に完了しました...";
             btnCustomDateView_Click(sender, EventArgs.Empty);
